@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panw As System.Windows.Forms.Panel
+    Friend WithEvents RBanw4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBanw3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBanw2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBanw1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pnach As System.Windows.Forms.Panel
+    Friend WithEvents RBnach3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBnach2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBnach1 As System.Windows.Forms.RadioButton
+    Friend WithEvents PPhasen As System.Windows.Forms.Panel
+    Friend WithEvents RBgb As System.Windows.Forms.RadioButton
+    Friend WithEvents RBhbw As System.Windows.Forms.RadioButton
+    Friend WithEvents RBjbb As System.Windows.Forms.RadioButton
+    Friend WithEvents RBww As System.Windows.Forms.RadioButton
+    Friend WithEvents RBmw As System.Windows.Forms.RadioButton
+    Friend WithEvents RBfw As System.Windows.Forms.RadioButton
+    Friend WithEvents Pfarbe As System.Windows.Forms.Panel
+    Friend WithEvents RBf150 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBf60 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBf30 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBf15 As System.Windows.Forms.RadioButton
+    Friend WithEvents LBLanw As System.Windows.Forms.Label
+    Friend WithEvents LBLnach As System.Windows.Forms.Label
+    Friend WithEvents LBLwas As System.Windows.Forms.Label
+    Friend WithEvents LBLfarbe As System.Windows.Forms.Label
+    Friend WithEvents LBLtrub As System.Windows.Forms.Label
+    Friend WithEvents Ptrub As System.Windows.Forms.Panel
+    Friend WithEvents RBtrub1000 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBtrublautertun As System.Windows.Forms.RadioButton
+    Friend WithEvents RBtrub500 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBtrub200 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBtrub100 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBtrublow As System.Windows.Forms.RadioButton
+    Friend WithEvents RBtrupwhirlpool As System.Windows.Forms.RadioButton
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents LBLfreshwater As System.Windows.Forms.Label
+    Friend WithEvents Pfreshwater As System.Windows.Forms.Panel
+    Friend WithEvents RBfreshtrubsak As System.Windows.Forms.RadioButton
+    Friend WithEvents RBfreshtrub As System.Windows.Forms.RadioButton
+    Friend WithEvents RBfreshohne As System.Windows.Forms.RadioButton
+    Friend WithEvents LBLdn As System.Windows.Forms.Label
+    Friend WithEvents Pdn As System.Windows.Forms.Panel
+    Friend WithEvents RB2_5o As System.Windows.Forms.RadioButton
+    Friend WithEvents RB3o As System.Windows.Forms.RadioButton
+    Friend WithEvents RB2o As System.Windows.Forms.RadioButton
+    Friend WithEvents RB1_5o As System.Windows.Forms.RadioButton
+    Friend WithEvents RB150 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB125 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB80 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB100 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB65 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB50 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB40 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,77 @@
+Imports Microsoft.VisualBasic.PowerPacks
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RB25 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB4i As System.Windows.Forms.RadioButton
+    Friend WithEvents RB6i As System.Windows.Forms.RadioButton
+    Friend WithEvents RB3i As System.Windows.Forms.RadioButton
+    Friend WithEvents RB2i As System.Windows.Forms.RadioButton
+    Friend WithEvents RB4o As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents TXTMB3 As System.Windows.Forms.TextBox
+    Friend WithEvents TXTMB2 As System.Windows.Forms.TextBox
+    Friend WithEvents TXTMB1 As System.Windows.Forms.TextBox
+    Friend WithEvents TXTOPL2 As System.Windows.Forms.TextBox
+    Friend WithEvents TXTOPL1 As System.Windows.Forms.TextBox
+    Friend WithEvents TXTOPL As System.Windows.Forms.TextBox
+    Friend WithEvents LBLcal3 As System.Windows.Forms.Label
+    Friend WithEvents LBLOPL2 As System.Windows.Forms.Label
+    Friend WithEvents LBLcal2 As System.Windows.Forms.Label
+    Friend WithEvents LBLcal1 As System.Windows.Forms.Label
+    Friend WithEvents LBLOPL1 As System.Windows.Forms.Label
+    Friend WithEvents LBLOPL As System.Windows.Forms.Label
+    Friend WithEvents TXTnennweite As System.Windows.Forms.TextBox
+    Friend WithEvents LBLnennweite As System.Windows.Forms.Label
+    Friend WithEvents TXTanwendung3 As System.Windows.Forms.TextBox
+    Friend WithEvents LBLanwendung3 As System.Windows.Forms.Label
+    Friend WithEvents TXTanwendung2 As System.Windows.Forms.TextBox
+    Friend WithEvents LBLanwendung2 As System.Windows.Forms.Label
+    Friend WithEvents TXTanwendung As System.Windows.Forms.TextBox
+    Friend WithEvents LBLanwendung As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LBLtyp As System.Windows.Forms.Label
+    Friend WithEvents BTNready As System.Windows.Forms.Button
+    Friend WithEvents BTNprint As System.Windows.Forms.Button
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShape2 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape1 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape8 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape7 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape6 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape5 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape4 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape3 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape9 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents LBLtemp As System.Windows.Forms.Label
+    Friend WithEvents LineShape10 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents LineShape11 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LineShape12 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LBLalarm2 As System.Windows.Forms.Label
+    Friend WithEvents TXTwindows As System.Windows.Forms.TextBox
+    Friend WithEvents LBLwindows As System.Windows.Forms.Label
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents LBLAlarm As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents RBCOMBNE As System.Windows.Forms.RadioButton
+    Friend WithEvents RBKALI As System.Windows.Forms.RadioButton
+    Friend WithEvents RBBASIC As System.Windows.Forms.RadioButton
+    Friend WithEvents RBToC As System.Windows.Forms.RadioButton
+    Friend WithEvents M1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents Mmenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Mlang As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Men As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Mde As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Mend As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btnend As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+
+End Class
