@@ -74,12 +74,14 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Shows the phases group and hides colour, turbidity and fresh water. The sizes group is left
-    ''' as it is.
+    ''' Shows the phases group and hides colour, turbidity, fresh water and the sizes group.
     ''' </summary>
     Private Sub RBnach1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBnach1.CheckedChanged
         LBLwas.Visible = True
         PPhasen.Visible = True
+
+        LBLdn.Visible = False
+        Pdn.Visible = False
 
         LBLfarbe.Visible = False
         Pfarbe.Visible = False
@@ -128,6 +130,7 @@ Partial Public Class Form1
 
         LBLwas.Visible = False
         LBLnach.Visible = False
+        Pnach.Visible = False
         PPhasen.Visible = False
 
         LBLfarbe.Visible = False

@@ -780,7 +780,7 @@ Partial Public Class Form1
 
                         TXTOPL.Text = "16"
                         TXTOPL1.Text = "42"
-                        TXTOPL2.Text = "22"
+                        TXTOPL2.Text = "42"
 
                         LBLAlarm.Text = ""
                         LBLalarm2.Text = ""
@@ -1111,7 +1111,7 @@ Partial Public Class Form1
 
                         TXTOPL.Text = "8"
                         TXTOPL1.Text = "8"
-                        TXTOPL2.Text = "42"
+                        TXTOPL2.Text = "22"
 
                         LBLAlarm.Text = ""
                         LBLalarm2.Text = ""
@@ -1281,7 +1281,7 @@ Partial Public Class Form1
 
                         TXTOPL.Text = "12"
                         TXTOPL1.Text = "8"
-                        TXTOPL2.Text = "34"
+                        TXTOPL2.Text = "37"
 
                         LBLAlarm.Text = ""
                         LBLalarm2.Text = ""
@@ -1396,7 +1396,7 @@ Partial Public Class Form1
                         TXTOPL1.Text = "58"
                         TXTOPL2.Text = "58"
 
-                        LBLAlarm.Text = bez(3)
+                        LBLAlarm.Text = bez(2)
                         LBLalarm2.Text = bez(8)
 
                     ElseIf RB80.Checked = True Then
@@ -2076,8 +2076,6 @@ Partial Public Class Form1
 
 
                 ElseIf RBf150.Checked = True Then
-                    ' In this table some rows carry warnings even where the lengths match other
-                    ' tables. RB25 keeps 6, 10, 10 but adds bez(2) and bez(40).
                     LBLanwendung3.Visible = True
                     TXTanwendung3.Text = RBf150.Text
                     TXTanwendung3.Visible = True
@@ -2154,7 +2152,7 @@ Partial Public Class Form1
                         TXTOPL2.Text = "10"
 
                         LBLAlarm.Text = bez(2)
-                        LBLalarm2.Text = bez(40)
+                        LBLalarm2.Text = bez(9)
 
                     ElseIf RB2i.Checked = True Then
                         LBLnennweite.Visible = True
@@ -2271,7 +2269,7 @@ Partial Public Class Form1
                         TXTnennweite.Text = RB6i.Text
                         TXTnennweite.Visible = True
 
-                        TXTOPL.Text = "546"
+                        TXTOPL.Text = "46"
                         TXTOPL1.Text = "58"
                         TXTOPL2.Text = "58"
 
@@ -4556,10 +4554,6 @@ Partial Public Class Form1
             ' moves them back, so they stay there after a later click on another application.
             Pdn.Left = 254
             LBLdn.Left = 254
-
-            ' LBLanwendung's text is written only in this branch. The other applications leave
-            ' whatever it showed last.
-            LBLanwendung.Text = RBanw4.Text
 
             If RB1_5o.Checked = True Then
                 LBLnennweite.Visible = True

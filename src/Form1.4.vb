@@ -117,6 +117,7 @@ Partial Public Class Form1
         Nennweite_checked(Ch)
 
         En = True
+        Nennweiten_enablen(En)
 
     End Sub
 #End Region
@@ -406,8 +407,13 @@ Partial Public Class Form1
         ' disk.
         mywrite.Close()
 
-        ' This opens the sheet with whatever program Windows has associated with .txt files.
-        Diagnostics.Process.Start(Instpfad + "\Mpointconfig.txt")
+        ' This opens the sheet with whatever program Windows has associated with .txt files. Mono
+        ' cannot do that, so there the desktop's opener gets the sheet's real path.
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            Diagnostics.Process.Start(Instpfad + "\Mpointconfig.txt")
+        Else
+            Diagnostics.Process.Start("xdg-open", """" + IO.Path.Combine(Instpfad, "Mpointconfig.txt") + """")
+        End If
 
 
         ' The end button appears only after a sheet has been written.
