@@ -74,11 +74,20 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Shows the phases group and hides colour, turbidity, fresh water and the sizes group.
+    ''' Shows the phases group, clears its choices and hides colour, turbidity, fresh water and the
+    ''' sizes group.
     ''' </summary>
     Private Sub RBnach1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBnach1.CheckedChanged
         LBLwas.Visible = True
         PPhasen.Visible = True
+
+        ' Cleared before the sizes are hidden, because clearing a checked phase shows them again.
+        RBww.Checked = False
+        RBjbb.Checked = False
+        RBhbw.Checked = False
+        RBgb.Checked = False
+        RBmw.Checked = False
+        RBfw.Checked = False
 
         LBLdn.Visible = False
         Pdn.Visible = False
@@ -101,6 +110,12 @@ Partial Public Class Form1
         Pfarbe.Top = Panw.Top
         LBLfarbe.Left = 487
         Pfarbe.Left = 487
+
+        ' As under RBanw2 the colour choices are cleared, here before the sizes are hidden.
+        RBf15.Checked = False
+        RBf150.Checked = False
+        RBf30.Checked = False
+        RBf60.Checked = False
 
         LBLdn.Visible = False
         Pdn.Visible = False
@@ -322,6 +337,9 @@ Partial Public Class Form1
 
         LBLdn.Visible = True
         Pdn.Visible = True
+        ' A fresh-water choice under RBanw3 may have disabled 11 sizes.
+        En = True
+        Nennweiten_enablen(En)
 
         ' Clears 15 sizes; RB4i and RB4o are not in this list.
         RB1_5o.Checked = False

@@ -2183,9 +2183,9 @@ Partial Public Class Form1
                         TXTnennweite.Text = RB3i.Text
                         TXTnennweite.Visible = True
 
-                        TXTOPL.Text = "19"
-                        TXTOPL1.Text = "19"
-                        TXTOPL2.Text = "47"
+                        TXTOPL.Text = "5"
+                        TXTOPL1.Text = "22"
+                        TXTOPL2.Text = "58"
 
                         LBLAlarm.Text = ""
                         LBLalarm2.Text = ""

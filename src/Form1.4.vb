@@ -193,6 +193,7 @@ Partial Public Class Form1
         For i = 0 To 68 'Anzahl gesamt aller Texte einfügen
             bez(i) = myread.ReadLine
         Next
+        myread.Close()
 
         ' These two menu checks are set as a pair so that only one language shows as active.
         Mde.Checked = True
@@ -328,6 +329,7 @@ Partial Public Class Form1
         For i = 0 To 68 'Anzahl gesamt aller Texte einfügen
             bez(i) = myread.ReadLine
         Next
+        myread.Close()
 
 
         Mde.Checked = False

@@ -7,6 +7,7 @@ Public Class SelectionRules
     <Theory>
     <InlineData("RBanw1 RBnach1 RBfw")>
     <InlineData("RBanw4 RB100 BTNready")>
+    <InlineData("RBanw4")>
     Public Sub ChoicesAfterFreshWaterOpenTheSizesAgain(ByVal path As String)
         Using form = Open(NewFolder())
             Pick(form, "RBanw3 RBtrublow RBfreshohne")
@@ -30,6 +31,16 @@ Public Class SelectionRules
         End Using
     End Sub
 
+    <Theory>
+    <InlineData("RBnach1 RBww RBnach2 RBnach1 RBww")>
+    <InlineData("RBnach2 RBf150 RBnach1 RBnach2 RBf150")>
+    Public Sub AChoiceTakenAgainAfterGoingBackShowsTheSizes(ByVal path As String)
+        Using form = Open(NewFolder())
+            Pick(form, "RBanw1 " & path)
+            Assert.True(form.Pdn.Visible)
+        End Using
+    End Sub
+
 End Class
 
 ''' <summary>
@@ -41,7 +52,7 @@ Public Class ResultRules
     <Fact>
     Public Sub ChoicesOfAPathLeftEarlierDoNotDecideTheRow()
         Using form = Open(NewFolder())
-            ' RBf60 stays checked, hidden, after Turbidity replaces Color.
+            ' RBf60, picked under Color, is left when Turbidity replaces Color.
             Pick(form, "RBanw1 RBnach2 RBf60 RBnach1 RBww RB150 BTNready")
             Assert.Equal(Text("en", 28), form.TXTanwendung3.Text)
             Assert.Equal({"50", "42", "58"}, {form.TXTOPL.Text, form.TXTOPL1.Text, form.TXTOPL2.Text})
@@ -76,6 +87,7 @@ Public Class ResultRules
     <InlineData("RBanw1 RBnach1 RBgb RB2i", "12", "8", "37", 0)>
     <InlineData("RBanw1 RBnach1 RBgb RB6i", "46", "58", "58", 8)>
     <InlineData("RBanw1 RBnach2 RBf150 RB25", "6", "10", "10", 9)>
+    <InlineData("RBanw1 RBnach2 RBf150 RB3i", "5", "22", "58", 0)>
     <InlineData("RBanw1 RBnach2 RBf150 RB6i", "46", "58", "58", 6)>
     Public Sub RowsGiveTheirLengthsAndWarning(ByVal path As String, ByVal opl As String, ByVal opl1 As String, ByVal opl2 As String, ByVal warning As Integer)
         Using form = Open(NewFolder())
