@@ -35,7 +35,7 @@ Partial Class Form1
         Me.LBLfarbe = New System.Windows.Forms.Label
         Me.LBLtrub = New System.Windows.Forms.Label
         Me.Ptrub = New System.Windows.Forms.Panel
-        Me.RBtrupwhirlpool = New System.Windows.Forms.RadioButton
+        Me.RBtrubwhirlpool = New System.Windows.Forms.RadioButton
         Me.RBtrub1000 = New System.Windows.Forms.RadioButton
         Me.RBtrublautertun = New System.Windows.Forms.RadioButton
         Me.RBtrub500 = New System.Windows.Forms.RadioButton
@@ -69,7 +69,7 @@ Partial Class Form1
         Me.RB25 = New System.Windows.Forms.RadioButton
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.Panel2 = New System.Windows.Forms.Panel
-        Me.RBCOMBNE = New System.Windows.Forms.RadioButton
+        Me.RBCOMBINE = New System.Windows.Forms.RadioButton
         Me.RBKALI = New System.Windows.Forms.RadioButton
         Me.RBBASIC = New System.Windows.Forms.RadioButton
         Me.RBToC = New System.Windows.Forms.RadioButton
@@ -471,7 +471,7 @@ Partial Class Form1
         '
         Me.Ptrub.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.Ptrub.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Ptrub.Controls.Add(Me.RBtrupwhirlpool)
+        Me.Ptrub.Controls.Add(Me.RBtrubwhirlpool)
         Me.Ptrub.Controls.Add(Me.RBtrub1000)
         Me.Ptrub.Controls.Add(Me.RBtrublautertun)
         Me.Ptrub.Controls.Add(Me.RBtrub500)
@@ -484,17 +484,17 @@ Partial Class Form1
         Me.Ptrub.TabIndex = 12
         Me.Ptrub.Visible = False
         '
-        'RBtrupwhirlpool
+        'RBtrubwhirlpool
         '
-        Me.RBtrupwhirlpool.AutoSize = True
-        Me.RBtrupwhirlpool.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.RBtrupwhirlpool.Location = New System.Drawing.Point(23, 127)
-        Me.RBtrupwhirlpool.Name = "RBtrupwhirlpool"
-        Me.RBtrupwhirlpool.Size = New System.Drawing.Size(171, 17)
-        Me.RBtrupwhirlpool.TabIndex = 7
-        Me.RBtrupwhirlpool.TabStop = True
-        Me.RBtrupwhirlpool.Text = "turbidity measurement whirlpool"
-        Me.RBtrupwhirlpool.UseVisualStyleBackColor = True
+        Me.RBtrubwhirlpool.AutoSize = True
+        Me.RBtrubwhirlpool.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.RBtrubwhirlpool.Location = New System.Drawing.Point(23, 127)
+        Me.RBtrubwhirlpool.Name = "RBtrubwhirlpool"
+        Me.RBtrubwhirlpool.Size = New System.Drawing.Size(171, 17)
+        Me.RBtrubwhirlpool.TabIndex = 7
+        Me.RBtrubwhirlpool.TabStop = True
+        Me.RBtrubwhirlpool.Text = "turbidity measurement whirlpool"
+        Me.RBtrubwhirlpool.UseVisualStyleBackColor = True
         '
         'RBtrub1000
         '
@@ -922,7 +922,7 @@ Partial Class Form1
         '
         'Panel2
         '
-        Me.Panel2.Controls.Add(Me.RBCOMBNE)
+        Me.Panel2.Controls.Add(Me.RBCOMBINE)
         Me.Panel2.Controls.Add(Me.RBKALI)
         Me.Panel2.Controls.Add(Me.RBBASIC)
         Me.Panel2.Controls.Add(Me.RBToC)
@@ -931,18 +931,18 @@ Partial Class Form1
         Me.Panel2.Size = New System.Drawing.Size(373, 26)
         Me.Panel2.TabIndex = 75
         '
-        'RBCOMBNE
+        'RBCOMBINE
         '
-        Me.RBCOMBNE.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.RBCOMBNE.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.RBCOMBNE.Location = New System.Drawing.Point(282, 6)
-        Me.RBCOMBNE.Name = "RBCOMBNE"
-        Me.RBCOMBNE.Size = New System.Drawing.Size(80, 17)
-        Me.RBCOMBNE.TabIndex = 3
-        Me.RBCOMBNE.TabStop = True
-        Me.RBCOMBNE.Text = "COMBINE"
-        Me.RBCOMBNE.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RBCOMBNE.UseVisualStyleBackColor = False
+        Me.RBCOMBINE.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.RBCOMBINE.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.RBCOMBINE.Location = New System.Drawing.Point(282, 6)
+        Me.RBCOMBINE.Name = "RBCOMBINE"
+        Me.RBCOMBINE.Size = New System.Drawing.Size(80, 17)
+        Me.RBCOMBINE.TabIndex = 3
+        Me.RBCOMBINE.TabStop = True
+        Me.RBCOMBINE.Text = "COMBINE"
+        Me.RBCOMBINE.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.RBCOMBINE.UseVisualStyleBackColor = False
         '
         'RBKALI
         '

@@ -254,7 +254,7 @@ Partial Public Class Form1
         RBtrub500.Text = bez(37)
         RBtrub1000.Text = bez(38)
         RBtrublautertun.Text = bez(39)
-        RBtrupwhirlpool.Text = bez(40)
+        RBtrubwhirlpool.Text = bez(40)
         '########################################################################
         'Wasserquelle Variablen
         RBfreshohne.Text = bez(41)
@@ -372,7 +372,7 @@ Partial Public Class Form1
             mywrite.WriteLine(LBLtyp.Text + ":" + "   BASIC")
         ElseIf RBKALI.Checked = True Then
             mywrite.WriteLine(LBLtyp.Text + ":" + "   KALI")
-        ElseIf RBCOMBNE.Checked = True Then
+        ElseIf RBCOMBINE.Checked = True Then
             mywrite.WriteLine(LBLtyp.Text + ":" + "   COMBINE")
         End If
 
@@ -472,7 +472,7 @@ Partial Public Class Form1
         RBtrub500.Checked = False
         RBtrub1000.Checked = False
         RBtrublautertun.Checked = False
-        RBtrupwhirlpool.Checked = False
+        RBtrubwhirlpool.Checked = False
 
         LBLfreshwater.Visible = False
         Pfreshwater.Visible = False
@@ -506,7 +506,7 @@ Partial Public Class Form1
         RBBASIC.Visible = False
         RBToC.Visible = False
         RBKALI.Visible = False
-        RBCOMBNE.Visible = False
+        RBCOMBINE.Visible = False
 
         TXTanwendung.Text = ""
         TXTanwendung2.Text = ""

@@ -28,8 +28,8 @@ Partial Public Class Form1
         RBBASIC.Visible = False
         RBKALI.Checked = False
         RBKALI.Visible = False
-        RBCOMBNE.Checked = False
-        RBCOMBNE.Visible = False
+        RBCOMBINE.Checked = False
+        RBCOMBINE.Visible = False
 
         TXTnennweite.Text = Nothing
 
@@ -2553,15 +2553,15 @@ Partial Public Class Form1
                     RBBASIC.Visible = True
                     RBBASIC.Checked = True
 
-                    RBCOMBNE.Visible = True
+                    RBCOMBINE.Visible = True
 
                 ElseIf RBfreshtrub.Checked = True Then
 
 
                     TXTanwendung3.Text = RBfreshtrub.Text
 
-                    RBCOMBNE.Checked = True
-                    RBCOMBNE.Visible = True
+                    RBCOMBINE.Checked = True
+                    RBCOMBINE.Visible = True
 
                     ' The LBLcal labels and TXTMB fields are made visible here. RBfreshohne does
                     ' not hide them, so after a click on this sub-choice they stay visible on a
@@ -2581,8 +2581,8 @@ Partial Public Class Form1
 
                     TXTanwendung3.Text = RBfreshtrubsak.Text
 
-                    RBCOMBNE.Checked = True
-                    RBCOMBNE.Visible = True
+                    RBCOMBINE.Checked = True
+                    RBCOMBINE.Visible = True
                     LBLcal1.Visible = True
                     LBLcal2.Visible = True
                     LBLcal3.Visible = True
@@ -3376,7 +3376,7 @@ Partial Public Class Form1
                 End If
 
 
-            ElseIf RBtrublautertun.Checked = True Or RBtrupwhirlpool.Checked = True Or RBtrub100.Checked = True Then
+            ElseIf RBtrublautertun.Checked = True Or RBtrubwhirlpool.Checked = True Or RBtrub100.Checked = True Then
 
                 LBLanwendung2.Visible = True
                 TXTanwendung2.Visible = True
@@ -3390,17 +3390,17 @@ Partial Public Class Form1
                 If RBtrublautertun.Checked = True Then
                     LBLanwendung2.Text = bez(1)
                     TXTanwendung2.Text = RBtrublautertun.Text
-                    RBCOMBNE.Checked = True
-                    RBCOMBNE.Visible = True
+                    RBCOMBINE.Checked = True
+                    RBCOMBINE.Visible = True
                     TXTwindows.Text = bez(0)
 
-                ElseIf RBtrupwhirlpool.Checked = True Then
+                ElseIf RBtrubwhirlpool.Checked = True Then
                     LBLanwendung2.Text = bez(1)
-                    TXTanwendung2.Text = RBtrupwhirlpool.Text
-                    ' RBKALI is preselected here while RBCOMBNE is shown beside it. The other two
-                    ' sub-choices of this group offer only RBCOMBNE.
+                    TXTanwendung2.Text = RBtrubwhirlpool.Text
+                    ' RBKALI is preselected here while RBCOMBINE is shown beside it. The other two
+                    ' sub-choices of this group offer only RBCOMBINE.
                     RBKALI.Checked = True
-                    RBCOMBNE.Visible = True
+                    RBCOMBINE.Visible = True
                     RBKALI.Visible = True
 
                     ' Only this sub-choice writes bez(13) to TXTwindows; every other branch of
@@ -3413,8 +3413,8 @@ Partial Public Class Form1
                     TXTanwendung2.Text = "...100 EBC"
                     LBLanwendung2.Text = bez(12)
 
-                    RBCOMBNE.Checked = True
-                    RBCOMBNE.Visible = True
+                    RBCOMBINE.Checked = True
+                    RBCOMBINE.Visible = True
 
                     TXTwindows.Text = bez(0)
                 End If

@@ -60,7 +60,7 @@ Partial Public Class Form1
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
     Friend WithEvents LBLAlarm As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents RBCOMBNE As System.Windows.Forms.RadioButton
+    Friend WithEvents RBCOMBINE As System.Windows.Forms.RadioButton
     Friend WithEvents RBKALI As System.Windows.Forms.RadioButton
     Friend WithEvents RBBASIC As System.Windows.Forms.RadioButton
     Friend WithEvents RBToC As System.Windows.Forms.RadioButton

@@ -34,7 +34,7 @@ Partial Class Form1
     Friend WithEvents RBtrub200 As System.Windows.Forms.RadioButton
     Friend WithEvents RBtrub100 As System.Windows.Forms.RadioButton
     Friend WithEvents RBtrublow As System.Windows.Forms.RadioButton
-    Friend WithEvents RBtrupwhirlpool As System.Windows.Forms.RadioButton
+    Friend WithEvents RBtrubwhirlpool As System.Windows.Forms.RadioButton
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents LBLfreshwater As System.Windows.Forms.Label
     Friend WithEvents Pfreshwater As System.Windows.Forms.Panel

@@ -165,7 +165,7 @@ Partial Public Class Form1
         RBtrub200.Checked = False
         RBtrub500.Checked = False
         RBtrublautertun.Checked = False
-        RBtrupwhirlpool.Checked = False
+        RBtrubwhirlpool.Checked = False
         Btnend.Visible = False
 
 
@@ -296,7 +296,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub RBtrupwhirlpool_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtrupwhirlpool.CheckedChanged
+    Private Sub RBtrubwhirlpool_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtrubwhirlpool.CheckedChanged
 
         LBLfreshwater.Visible = False
         Pfreshwater.Visible = False

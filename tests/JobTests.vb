@@ -104,7 +104,7 @@ Public Class JobTests
             Assert.Equal("...200 EBC", form.TXTanwendung2.Text)
             Assert.False(form.TXTanwendung3.Visible)
             Assert.True(form.RBKALI.Visible And form.RBKALI.Checked)
-            Assert.False(form.RBToC.Visible Or form.RBBASIC.Visible Or form.RBCOMBNE.Visible)
+            Assert.False(form.RBToC.Visible Or form.RBBASIC.Visible Or form.RBCOMBINE.Visible)
             Assert.Equal("DN 100", form.TXTnennweite.Text)
             Assert.Equal({"59", "19", "22"}, {form.TXTOPL.Text, form.TXTOPL1.Text, form.TXTOPL2.Text})
             Assert.Equal(Text("en", 0), form.TXTwindows.Text)
