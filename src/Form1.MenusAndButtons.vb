@@ -80,7 +80,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' This is run on both check and uncheck. It moves the nominal size block to x = 720, shows it,
-    ''' and passes False and True through the form fields Ch and En.
+    ''' clears every size and enables them all.
     ''' </summary>
     Private Sub RBmw_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBmw.CheckedChanged
 
@@ -91,12 +91,9 @@ Partial Public Class Form1
         LBLdn.Visible = True
         Pdn.Visible = True 'Wenn Meer- oder Abwasser neue Nennweitenauswahl einschalten
 
-        ' Ch is kept as a form field and passed as the argument.
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweite_checked(False)
 
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
 
     End Sub
 
@@ -113,11 +110,9 @@ Partial Public Class Form1
         LBLdn.Visible = True
         Pdn.Visible = True 'Wenn Meer- oder Abwasser neue Nennweitenauswahl einschalten
 
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweite_checked(False)
 
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
 
     End Sub
 #End Region

@@ -4544,11 +4544,8 @@ Partial Public Class Form1
 
             TXTwindows.Text = bez(0)
 
-            'Einstellung der Nenngröße enablen by En
-            En = True
-            ' En is set before the call and passed in. This method sets it only here and never
-            ' sets it back to False.
-            Nennweiten_enablen(En)
+            'Einstellung der Nenngröße enablen
+            Nennweiten_enablen(True)
 
             ' Pdn and LBLdn move to x = 254 only in this branch. No other branch of this method
             ' moves them back, so they stay there after a later click on another application.

@@ -208,10 +208,8 @@ Partial Public Class Form1
 
         ' Sizes are enabled again because a fresh-water choice made earlier may have disabled 11
         ' of them.
-        En = True
-        Nennweiten_enablen(En)
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweiten_enablen(True)
+        Nennweite_checked(False)
 
         Btnend.Visible = False
     End Sub
@@ -226,11 +224,9 @@ Partial Public Class Form1
         LBLdn.Visible = True
         Pdn.Visible = True
 
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
 
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweite_checked(False)
 
         Btnend.Visible = False
 
@@ -246,11 +242,9 @@ Partial Public Class Form1
         LBLdn.Visible = True
         Pdn.Visible = True
 
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
 
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweite_checked(False)
 
         Btnend.Visible = False
 
@@ -266,11 +260,9 @@ Partial Public Class Form1
         LBLdn.Visible = True
         Pdn.Visible = True
 
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
 
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweite_checked(False)
 
         Btnend.Visible = False
 
@@ -286,11 +278,9 @@ Partial Public Class Form1
         LBLdn.Visible = True
         Pdn.Visible = True
 
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
 
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweite_checked(False)
 
         Btnend.Visible = False
 
@@ -306,10 +296,8 @@ Partial Public Class Form1
         LBLdn.Visible = True
         Pdn.Visible = True
 
-        En = True
-        Nennweiten_enablen(En)
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweiten_enablen(True)
+        Nennweite_checked(False)
 
         Btnend.Visible = False
 
@@ -338,8 +326,7 @@ Partial Public Class Form1
         LBLdn.Visible = True
         Pdn.Visible = True
         ' A fresh-water choice under RBanw3 may have disabled 11 sizes.
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
 
         ' Clears 15 sizes; RB4i and RB4o are not in this list.
         RB1_5o.Checked = False
@@ -366,8 +353,7 @@ Partial Public Class Form1
 
         ' A fresh-water choice disables the 11 sizes, which leaves only RB100, RB125, RB150, RB4i,
         ' RB6i and RB4o open for selection.
-        En = False
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(False)
 
         ' After fresh water in the third column, sizes move to the fourth column.
         LBLdn.Left = 720
@@ -435,8 +421,7 @@ Partial Public Class Form1
 
     Private Sub RBfreshtrub_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBfreshtrub.CheckedChanged
 
-        En = False
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(False)
 
         LBLdn.Left = 720
         LBLdn.Top = LBLanw.Top
@@ -457,8 +442,7 @@ Partial Public Class Form1
 
     Private Sub RBfreshtrubsak_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBfreshtrubsak.CheckedChanged
 
-        En = False
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(False)
 
         LBLdn.Left = 720
         LBLdn.Top = LBLanw.Top
@@ -495,11 +479,9 @@ Partial Public Class Form1
 
         LBLdn.Visible = True
         Pdn.Visible = True
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
 
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweite_checked(False)
 
         Btnend.Visible = False
 
@@ -521,11 +503,9 @@ Partial Public Class Form1
         LBLdn.Visible = True
         Pdn.Visible = True
 
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
 
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweite_checked(False)
         Btnend.Visible = False
     End Sub
 
@@ -544,11 +524,9 @@ Partial Public Class Form1
 
         LBLdn.Visible = True
         Pdn.Visible = True
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
 
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweite_checked(False)
         Btnend.Visible = False
     End Sub
 
@@ -568,11 +546,9 @@ Partial Public Class Form1
         LBLdn.Visible = True
         Pdn.Visible = True
 
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
 
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweite_checked(False)
 
         Btnend.Visible = False
 
@@ -587,10 +563,8 @@ Partial Public Class Form1
         PPhasen.Visible = False
         LBLfarbe.Visible = False
         Pfarbe.Visible = False
-        En = True
-        Nennweiten_enablen(En)
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweiten_enablen(True)
+        Nennweite_checked(False)
 
         LBLdn.Left = 487
         LBLdn.Visible = True
@@ -607,11 +581,9 @@ Partial Public Class Form1
         LBLdn.Visible = True
         Pdn.Visible = True
         ' Clearing before or after enabling has the same result; both only set properties.
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweite_checked(False)
 
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
         Btnend.Visible = False
 
     End Sub
@@ -622,10 +594,8 @@ Partial Public Class Form1
         Pdn.Left = 720
         LBLdn.Visible = True
         Pdn.Visible = True
-        Ch = False
-        Nennweite_checked(Ch)
-        En = True
-        Nennweiten_enablen(En)
+        Nennweite_checked(False)
+        Nennweiten_enablen(True)
         Btnend.Visible = False
     End Sub
 
@@ -635,11 +605,9 @@ Partial Public Class Form1
         Pdn.Left = 720
         LBLdn.Visible = True
         Pdn.Visible = True
-        Ch = False
-        Nennweite_checked(Ch)
+        Nennweite_checked(False)
 
-        En = True
-        Nennweiten_enablen(En)
+        Nennweiten_enablen(True)
         Btnend.Visible = False
     End Sub
 
@@ -649,10 +617,8 @@ Partial Public Class Form1
         Pdn.Left = 720
         LBLdn.Visible = True
         Pdn.Visible = True
-        Ch = False
-        Nennweite_checked(Ch)
-        En = True
-        Nennweiten_enablen(En)
+        Nennweite_checked(False)
+        Nennweiten_enablen(True)
         Btnend.Visible = False
     End Sub
 

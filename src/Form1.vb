@@ -27,11 +27,6 @@ Partial Public Class Form1
     Friend WithEvents btnreset As System.Windows.Forms.Button
 
     ''' <summary>
-    ''' Class-level Dim fields are Private, and both flags start as False until code sets them.
-    ''' </summary>
-    Dim En As Boolean
-    Dim Ch As Boolean
-    ''' <summary>
     ''' This is the working directory when the form is constructed, which need not be the folder of
     ''' the executable. Changing the working directory later does not update this value.
     ''' </summary>
